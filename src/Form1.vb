@@ -339,6 +339,14 @@ Public Class Form1
         My.Settings.Design = 14
         My.Settings.Save()
     End Sub
+
+    ''' <summary>
+    ''' Brings back the style saved in My.Settings.Design. The Style menu's items stand in the order
+    ''' of the numbers they store (1 to 14), so a click on that item checks it and applies its style.
+    ''' </summary>
+    Sub Designauswahl()
+        CType(ButtonItem11.SubItems(My.Settings.Design - 1), ButtonItem).PerformClick()
+    End Sub
     Private Sub ButtonItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem2.Click
         MessageBoxEx.EnableGlass = False
         ' This local ergebnis hides the BMI field of the same name. The field is not touched here.
@@ -472,5 +480,25 @@ Public Class Form1
 
     Private Sub ButtonItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem25.Click
         System.Diagnostics.Process.Start("http://forum.example/forumdisplay.php?fid=12")
+    End Sub
+
+    ''' <summary>
+    ''' Reads the version file at My.Settings.UpdateURL: the first line is the newest version, the
+    ''' second the address of its download, which frmDownload loads when the user wants it. Without
+    ''' the server or a readable answer the program starts as before.
+    ''' </summary>
+    Sub Updatepruefung()
+        Dim zeilen() As String
+        Try
+            zeilen = New System.Net.WebClient().DownloadString(My.Settings.UpdateURL).Split({vbCr, vbLf}, StringSplitOptions.RemoveEmptyEntries)
+            If zeilen.Length < 2 OrElse New Version(zeilen(0)) <= New Version(Application.ProductVersion) Then Exit Sub
+        Catch
+            Exit Sub
+        End Try
+        If MessageBoxEx.Show("Version " & zeilen(0) & " ist verfügbar. Wollen Sie das Update jetzt herunterladen?", _
+        "Update verfügbar", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
+            frmDownload.DownloadPfad2 = zeilen(1)
+            frmDownload.ShowDialog(Me)
+        End If
     End Sub
 End Class

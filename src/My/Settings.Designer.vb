@@ -187,6 +187,18 @@ Namespace My
                 Me("Altersklasse") = value
             End Set
         End Property
+        
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("http://localhost:8765/version.txt")>  _
+        Public Property UpdateURL() As String
+            Get
+                Return CType(Me("UpdateURL"),String)
+            End Get
+            Set
+                Me("UpdateURL") = value
+            End Set
+        End Property
     End Class
 End Namespace
 

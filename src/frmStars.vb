@@ -1,0 +1,3 @@
+Public Class frmStars
+
+End Class
