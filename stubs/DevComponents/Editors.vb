@@ -1,7 +1,6 @@
 ' Stand-in for the DevComponents control suite: its input editors and validators, written on
 ' System.Windows.Forms from what the program's forms call.
 Imports System.ComponentModel
-Imports System.Text.RegularExpressions
 Imports DevComponents.DotNetBar
 
 Namespace DevComponents.Editors
@@ -43,14 +42,8 @@ Namespace DevComponents.Editors
             End Set
         End Property
 
+        ' Kept only: Mono draws a right-aligned number under the up-down buttons, out of sight.
         Public Property InputHorizontalAlignment As eHorizontalAlignment
-            Get
-                Return CType(TextAlign, eHorizontalAlignment)
-            End Get
-            Set(value As eHorizontalAlignment)
-                TextAlign = CType(value, HorizontalAlignment)
-            End Set
-        End Property
 
         Public Property ShowUpDown As Boolean
             Get
@@ -94,7 +87,7 @@ Namespace DevComponents.DotNetBar.Validator
         Public Property HighlightColor As eHighlightColor
         Public Property EmptyValueIsValid As Boolean
 
-        Friend Overridable Function IsValid(value As String) As Boolean
+        Friend Function IsValid(value As String) As Boolean
             Return value.Trim() <> "" OrElse EmptyValueIsValid
         End Function
     End Class
@@ -107,14 +100,9 @@ Namespace DevComponents.DotNetBar.Validator
         End Sub
     End Class
 
+    ''' <summary>No expression is given to it, so it checks only for an empty value.</summary>
     Public Class RegularExpressionValidator
         Inherits ValidatorBase
-
-        Public Property ValidationExpression As String = ""
-
-        Friend Overrides Function IsValid(value As String) As Boolean
-            Return If(value = "", EmptyValueIsValid, Regex.IsMatch(value, ValidationExpression))
-        End Function
     End Class
 
     ''' <summary>Checks each control given a validator when it is left, and shows its ErrorMessage

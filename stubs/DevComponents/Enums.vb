@@ -93,7 +93,7 @@ End Namespace
 
 Namespace DevComponents.Editors
     Public Enum eHorizontalAlignment
-        Right = HorizontalAlignment.Right
+        Right
     End Enum
 End Namespace
 

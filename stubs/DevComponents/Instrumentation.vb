@@ -2,6 +2,7 @@
 ' labels and bar pointers, written on System.Windows.Forms from what the program's forms call.
 Imports System.ComponentModel
 Imports System.Drawing.Drawing2D
+Imports DevComponents.DotNetBar
 
 Namespace DevComponents.Instrumentation
     Public Class GaugeControl
@@ -51,11 +52,9 @@ Namespace DevComponents.Instrumentation
                 Using pen As New Pen(linear.BorderColor, linear.BorderWidth)
                     g.DrawRectangle(pen, left, top, width, bottom - top)
                 End Using
-                Using format As New StringFormat With {.Alignment = StringAlignment.Far, .LineAlignment = StringAlignment.Center}
-                    For Each label In linear.CustomLabels
-                        g.DrawString(label.Text, Font, Brushes.Black, New RectangleF(0, y(label.Value) - 10, left - 4, 20), format)
-                    Next
-                End Using
+                For Each label In linear.CustomLabels
+                    Draw(g, label.Text, Font, ForeColor, New RectangleF(0, y(label.Value) - 10, left - 4, 20), StringAlignment.Far, StringAlignment.Center)
+                Next
             Next
         End Sub
 

@@ -30,6 +30,7 @@ Public Class AuswertungTests
     Sub FrauMitBmi25HatPraeadipositas()
         AmUI(Sub()
                  Dim form = Starten()
+                 form.CheckBoxX1.Checked = True
                  Eingeben(form, form.CheckBoxX2, "25 - 34")
                  form.ButtonX1.PerformClick()
                  Assert.False(form.CheckBoxX1.Checked)
@@ -41,13 +42,22 @@ Public Class AuswertungTests
              End Sub)
     End Sub
 
+    Private Shared Function Hinweis(form As Form1, text As String) As Boolean
+        Return form.Controls.OfType(Of Label)().Any(Function(l) l.Text = text AndAlso l.Visible)
+    End Function
+
     <Fact>
-    Sub OhneGeschlechtErscheintDerHinweis()
+    Sub OhneGeschlechtOderAltersklasseErscheintDerHinweis()
         AmUI(Sub()
                  Dim form = Starten()
                  form.ButtonX1.PerformClick()
-                 Assert.Contains(form.Controls.OfType(Of Label)(), Function(l) l.Text = "Geschlecht auswählen..." AndAlso l.Visible)
+                 Assert.True(Hinweis(form, "Geschlecht auswählen..."))
                  Assert.Equal("", form.lblBMI.Text)
+                 ' With a sex but no age class the result is shown beside the hint.
+                 Eingeben(form, form.CheckBoxX1, "")
+                 form.ButtonX1.PerformClick()
+                 Assert.True(Hinweis(form, "Altersklasse auswählen..."))
+                 Assert.Equal("25", form.lblBMI.Text)
              End Sub)
     End Sub
 

@@ -24,13 +24,15 @@ Public Class UpdateTests
     End Sub
 
     <Fact>
-    Sub GleicheVersionOderKeinServerOeffnetNichts()
+    Sub OhneNeuereLesbareVersionOeffnetSichNichts()
         AmUI(Sub()
                  MitDialogen(Sub() Starten())
-                 Dim server = Hilfe.Server(Antwort(200, "6.0.0.0" & vbLf & "http://127.0.0.1/BMI6-6.0.0.0.exe"))
-                 My.Settings.UpdateURL = Adresse(server, "/version.txt")
-                 MitDialogen(Sub() Starten())
-                 server.Stop()
+                 For Each inhalt In {"6.0.0.0" & vbLf & "http://127.0.0.1/BMI6-6.0.0.0.exe", "keine Version" & vbLf & "http://127.0.0.1/"}
+                     Dim server = Hilfe.Server(Antwort(200, inhalt))
+                     My.Settings.UpdateURL = Adresse(server, "/version.txt")
+                     MitDialogen(Sub() Starten())
+                     server.Stop()
+                 Next
              End Sub)
     End Sub
 
