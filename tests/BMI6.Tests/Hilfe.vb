@@ -23,15 +23,15 @@ Module Hilfe
         Return faden
     End Function
 
-    ''' <summary>Runs the test on the UI thread with the settings reset; the update check goes
-    ''' to a closed port unless the test points it elsewhere.</summary>
+    ''' <summary>Runs the test on the UI thread with the settings reset.</summary>
     Sub AmUI(test As Action)
         Dim fehler As Exception = Nothing
         Using fertig As New ManualResetEventSlim
             Auftraege.Add(Sub()
                               Try
                                   My.Settings.Reset()
-                                  My.Settings.UpdateURL = "http://127.0.0.1:1/version.txt"
+                                  ' Not a first start, so that no Upgrade reloads an address that a test sets.
+                                  My.Settings.Upgraded = True
                                   My.Settings.Save()
                                   test()
                               Catch ex As Exception
@@ -48,8 +48,10 @@ Module Hilfe
         If fehler IsNot Nothing Then Throw New Exception(fehler.Message, fehler)
     End Sub
 
-    ''' <summary>Shows Form1 as the program does, so that Form1_Load runs.</summary>
-    Function Starten() As Form1
+    ''' <summary>Shows Form1 as the program does, so that Form1_Load runs; its update check asks
+    ''' the given address, by default a closed port.</summary>
+    Function Starten(Optional updateAdresse As String = "http://127.0.0.1:1/version.txt") As Form1
+        My.Settings("UpdateURL") = updateAdresse
         Dim form As New Form1
         form.Show()
         Application.DoEvents()

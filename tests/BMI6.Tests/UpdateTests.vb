@@ -9,9 +9,8 @@ Public Class UpdateTests
     Sub NeuereVersionBietetDenDownloadAn()
         AmUI(Sub()
                  Dim server = Hilfe.Server(Antwort(200, "6.1.0.0" & vbLf & "http://127.0.0.1/BMI6-6.1.0.0.exe" & vbLf))
-                 My.Settings.UpdateURL = Adresse(server, "/version.txt")
                  Dim frage = "", ziel = ""
-                 MitDialogen(Sub() Starten(),
+                 MitDialogen(Sub() Starten(Adresse(server, "/version.txt")),
                              Sub(box) frage = Antworten(box, "&Ja"),
                              Sub(download)
                                  ziel = DirectCast(download, frmDownload).lblDownloadURL.Text
@@ -29,8 +28,7 @@ Public Class UpdateTests
                  MitDialogen(Sub() Starten())
                  For Each inhalt In {"6.0.0.0" & vbLf & "http://127.0.0.1/BMI6-6.0.0.0.exe", "keine Version" & vbLf & "http://127.0.0.1/"}
                      Dim server = Hilfe.Server(Antwort(200, inhalt))
-                     My.Settings.UpdateURL = Adresse(server, "/version.txt")
-                     MitDialogen(Sub() Starten())
+                     MitDialogen(Sub() Starten(Adresse(server, "/version.txt")))
                      server.Stop()
                  Next
              End Sub)
