@@ -7,11 +7,10 @@ Imports System.Threading
 ''' serves HTTP answers on this machine.</summary>
 Module Hilfe
     Private ReadOnly Auftraege As New Concurrent.BlockingCollection(Of Action)
-    Private ReadOnly UIFaden As Thread = UIStarten()
 
-    ''' <summary>One STA thread for all tests: WinForms under Mono keeps its synchronisation
+    ''' <summary>Starts one STA thread for all tests: WinForms under Mono keeps its synchronisation
     ''' context's control on the thread that made it first.</summary>
-    Private Function UIStarten() As Thread
+    Sub New()
         Dim faden As New Thread(Sub()
                                     SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
                                     For Each auftrag In Auftraege.GetConsumingEnumerable()
@@ -20,8 +19,7 @@ Module Hilfe
                                 End Sub) With {.IsBackground = True}
         faden.SetApartmentState(ApartmentState.STA)
         faden.Start()
-        Return faden
-    End Function
+    End Sub
 
     ''' <summary>Runs the test on the UI thread with the settings reset.</summary>
     Sub AmUI(test As Action)
