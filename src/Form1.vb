@@ -8,11 +8,11 @@ Public Class Form1
     ''' </summary>
     Public ergebnis As Double
     ''' <summary>
-    ''' Wikipedia URL for the men's result, opened by wiki_link_mann when CheckBoxX1 is ticked.
+    ''' Wikipedia URL of the last result, opened by wiki_link_mann when CheckBoxX1 is ticked.
     ''' </summary>
     Public link_mann As String
     ''' <summary>
-    ''' Wikipedia URL for the women's result, opened by wiki_link_mann when CheckBoxX2 is ticked.
+    ''' Wikipedia URL of the last result, opened by wiki_link_mann when CheckBoxX2 is ticked.
     ''' </summary>
     Public link_frau As String
 
@@ -20,12 +20,12 @@ Public Class Form1
         Cursor = Cursors.WaitCursor
         TitleText = "Body Mass Index V" & Application.ProductVersion
         wiki_link_mann.Text = ""
-        Designauswahl()
-        RatingStar1.RatingValue = My.Settings.Bewertung
         If Not My.Settings.Upgraded Then
             My.Settings.Upgrade()
             My.Settings.Upgraded = True
         End If
+        Designauswahl()
+        RatingStar1.RatingValue = My.Settings.Bewertung
         ' Runs after the theme and rating are applied.
         Einstellungen_oeffnen()
         Updatepruefung()
@@ -144,6 +144,7 @@ Public Class Form1
 
 
         End If
+        link_frau = link_mann
     End Sub
     ''' <summary>
     ''' Same formula as maennlich, but every age range of the ideal value is one point lower.
@@ -184,8 +185,8 @@ Public Class Form1
     Sub bedeutung_frau()
         If ergebnis >= "0" Then
             lblText.Text = "<font color=""#FF0000""><b>Sie haben starkes Untergewicht!</b></font><br/><br/>Bitte lassen Sie sich dringend von einem Arzt beraten, da Ihr Gewicht lebensbedrohlich sein kann."
-            ' The women's path writes to the same wiki_link_mann label. Only the URL is kept
-            ' apart, in link_frau.
+            ' The women's path writes to the same wiki_link_mann label. The URL goes to link_frau
+            ' and, at the end, to link_mann as well.
             wiki_link_mann.Text = "Anorexia nervosa"
             link_frau = "http://de.wikipedia.org/wiki/Anorexia_nervosa"
         End If
@@ -224,6 +225,7 @@ Public Class Form1
             wiki_link_mann.Text = "Adipositas"
             link_frau = "http://de.wikipedia.org/wiki/Adipositas"
         End If
+        link_mann = link_frau
     End Sub
     Private Sub ButtonItem12_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonItem12.Click
         If ButtonItem12.Checked = True Then
@@ -422,8 +424,8 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The URL is picked from the sex checkbox as it stands when the link is clicked, not from the
-    ''' one used for the last evaluation.
+    ''' The URL is picked from the sex checkbox as it stands when the link is clicked. Both links hold
+    ''' the URL of the last evaluation, so either opens the article shown.
     ''' </summary>
     Private Sub wiki_link_mann_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles wiki_link_mann.LinkClicked
         If CheckBoxX1.Checked = True Then
@@ -448,7 +450,7 @@ Public Class Form1
         If CheckBox1.Checked = False Then
             CheckBoxX1.Checked = False
             CheckBoxX2.Checked = False
-            ComboBoxEx1.SelectedItem = 0
+            ComboBoxEx1.SelectedItem = Nothing
             txtGroesse.Text = ""
             txtGewicht.Text = ""
             Einstellung_speichern()

@@ -11,6 +11,8 @@ Public Class frmDownload
     Private WithEvents httpClient As WebClient
 
     Private Sub frmDownload_FormClosed(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        ' Closing the window ends a download that is still running.
+        If httpClient IsNot Nothing Then httpClient.CancelAsync()
         My.Settings.LocalPfad_Check = CheckPfad.Checked
         My.Settings.FormCloseCheck = CheckClose.Checked
         ' Saves settings on close
@@ -40,7 +42,7 @@ Public Class frmDownload
 
         lblDownloadURL.Text = DownloadPfad2
 
-        If lblDownloadURL.Text.StartsWith("http://") Then
+        If lblDownloadURL.Text.StartsWith("http://") OrElse lblDownloadURL.Text.StartsWith("https://") Then
             DownloadPfad2 = lblDownloadURL.Text
         Else
             lblDownloadURL.Text = "http://" & lblDownloadURL.Text
@@ -88,6 +90,7 @@ Public Class frmDownload
     End Sub
 
     Private Sub httpClient_DownloadFileCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.AsyncCompletedEventArgs) Handles httpClient.DownloadFileCompleted
+        If e.Cancelled Then Return
         If e.Error IsNot Nothing Then
             MessageBoxEx.Show(e.Error.Message, "Fehler", MessageBoxButtons.OK, MessageBoxIcon.Error)
             ProgressBar1.Visible = False

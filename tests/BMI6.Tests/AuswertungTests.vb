@@ -39,6 +39,9 @@ Public Class AuswertungTests
                  Assert.Equal("http://de.wikipedia.org/wiki/%C3%9Cbergewicht", form.link_frau)
                  Assert.Equal("<b>20-25</b>", form.lblNormalgewicht.Text)
                  Assert.Equal(My.Resources.frau_symbol.Size, form.ReflectionImage1.Image.Size)
+                 ' Ticking the other sex without a new evaluation keeps the shown article behind the link.
+                 form.CheckBoxX1.Checked = True
+                 Assert.Equal("http://de.wikipedia.org/wiki/%C3%9Cbergewicht", form.link_mann)
              End Sub)
     End Sub
 

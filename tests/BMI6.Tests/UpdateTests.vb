@@ -8,17 +8,20 @@ Public Class UpdateTests
     <Fact>
     Sub NeuereVersionBietetDenDownloadAn()
         AmUI(Sub()
-                 Dim server = Hilfe.Server(Antwort(200, "6.1.0.0" & vbLf & "http://127.0.0.1/BMI6-6.1.0.0.exe" & vbLf))
-                 Dim frage = "", ziel = ""
-                 MitDialogen(Sub() Starten(Adresse(server, "/version.txt")),
-                             Sub(box) frage = Antworten(box, "&Ja"),
-                             Sub(download)
-                                 ziel = DirectCast(download, frmDownload).lblDownloadURL.Text
-                                 download.Close()
-                             End Sub)
-                 server.Stop()
-                 Assert.Contains("6.1.0.0", frage)
-                 Assert.Equal("http://127.0.0.1/BMI6-6.1.0.0.exe", ziel)
+                 ' An https address is kept as it is.
+                 For Each datei In {"http://127.0.0.1/BMI6-6.1.0.0.exe", "https://127.0.0.1/BMI6-6.1.0.0.exe"}
+                     Dim server = Hilfe.Server(Antwort(200, "6.1.0.0" & vbLf & datei & vbLf))
+                     Dim frage = "", ziel = ""
+                     MitDialogen(Sub() Starten(Adresse(server, "/version.txt")),
+                                 Sub(box) frage = Antworten(box, "&Ja"),
+                                 Sub(download)
+                                     ziel = DirectCast(download, frmDownload).lblDownloadURL.Text
+                                     download.Close()
+                                 End Sub)
+                     server.Stop()
+                     Assert.Contains("6.1.0.0", frage)
+                     Assert.Equal(datei, ziel)
+                 Next
              End Sub)
     End Sub
 
