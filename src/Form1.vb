@@ -388,7 +388,7 @@ Public Class Form1
         ' with that state.
         frmStars.RatingStar1.RatingValue = RatingStar1.RatingValue
         Rating_Auswertung()
-        My.Settings.Bewertung = CInt(RatingStar1.RatingValue)
+        My.Settings.Bewertung = RatingStar1.RatingValue
         My.Settings.Save()
         frmStars.ShowDialog(Me)
     End Sub
